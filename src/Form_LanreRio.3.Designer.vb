@@ -1,0 +1,6 @@
+Partial Class Form_LanreRio
+    Inherits System.Windows.Forms.Form
+
+    Private WithEvents TabControl_Pages As System.Windows.Forms.TabControl
+
+End Class

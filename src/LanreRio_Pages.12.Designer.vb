@@ -1,0 +1,4 @@
+Partial Class LanreRio_Pages
+    Inherits System.Windows.Forms.Form
+
+End Class
