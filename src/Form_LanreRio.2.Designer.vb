@@ -1,4 +1,4 @@
-Public Partial Class Form_LanreRio
+Public Partial Class WelmeMex
     Inherits System.Windows.Forms.Form
 
     Public Sub New()

@@ -1,10 +1,10 @@
-Partial Public Class Form_LanreRio
+Partial Public Class WelmeMex
     Inherits System.Windows.Forms.Form
 
 #Region " Windows Form Designer generated code "
 
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart3()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form_LanreRio))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(WelmeMex))
         '
         'GroupBox_Page_Network
         '

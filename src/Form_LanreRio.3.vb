@@ -2,7 +2,7 @@ Option Strict On
 Option Explicit On
 
 
-Partial Public Class Form_LanreRio
+Partial Public Class WelmeMex
     Inherits System.Windows.Forms.Form
 
 
@@ -10,7 +10,7 @@ Partial Public Class Form_LanreRio
 
     <Global.System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart4()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form_LanreRio))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(WelmeMex))
         Me.GroupBox_MenuDelay.Location = New System.Drawing.Point(6, 203)
         Me.GroupBox_MenuDelay.Name = "GroupBox_MenuDelay"
         Me.GroupBox_MenuDelay.Size = New System.Drawing.Size(351, 107)

@@ -2,7 +2,7 @@ Imports System.Diagnostics
 Imports Microsoft.Win32
 Imports VB = Microsoft.VisualBasic
 
-Partial Public Class Form_LanreRio
+Partial Public Class WelmeMex
     Inherits System.Windows.Forms.Form
 
     Private Sub FormLanreRio_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -389,6 +389,19 @@ Partial Public Class Form_LanreRio
     Function Message_LogOff_Required()
         Return MessageBox.Show("You may need to LOG OFF and back on for the change(s) to take effect!", "Log Off Recommended!", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Function
+
+    Function Message_Status_Success()
+        Return MessageBox.Show("The change was made successfully!", "Success!", MessageBoxButtons.OK, MessageBoxIcon.Information)
+    End Function
+
+    Function Message_Status_Fail()
+        Return MessageBox.Show("The change could not be made!", "Failed!", MessageBoxButtons.OK, MessageBoxIcon.Error)
+    End Function
+
+    Private Sub ATI_Check()
+        'Show the ATI group only where the CCC desktop right-click handler is registered.
+        GroupBox_ATI.Visible = Not Registry.ClassesRoot.OpenSubKey("Directory\Background\shellex\ContextMenuHandlers\ACE") Is Nothing
+    End Sub
 
     Private Sub Button_DebugXP_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button_DebugXP.Click
         Change_View_XP()

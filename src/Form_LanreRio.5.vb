@@ -2,7 +2,7 @@ Imports Microsoft.Win32
 Imports System.IO
 Imports System.Environment
 
-Partial Public Class Form_LanreRio
+Partial Public Class WelmeMex
     Inherits System.Windows.Forms.Form
 
 #Region "Tweaks Menu Things"

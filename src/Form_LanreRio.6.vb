@@ -4,7 +4,7 @@ Option Explicit On
 Imports System.Diagnostics
 Imports Microsoft.Win32
 
-Partial Public Class Form_LanreRio
+Partial Public Class WelmeMex
     Inherits System.Windows.Forms.Form
 
     Private Sub Button_ZipRemove_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_ZipRemove.Click

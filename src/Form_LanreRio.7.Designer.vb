@@ -1,9 +1,9 @@
-Partial Class Form_LanreRio
+Partial Class WelmeMex
     Inherits System.Windows.Forms.Form
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form_LanreRio))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(WelmeMex))
         Me.Label_Disclaimer = New System.Windows.Forms.Label
         Me.LabelLineV = New System.Windows.Forms.Label
         Me.LabelLineH = New System.Windows.Forms.Label

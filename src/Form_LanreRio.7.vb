@@ -1,6 +1,6 @@
 Imports Microsoft.Win32
 
-Partial Public Class Form_LanreRio
+Partial Public Class WelmeMex
     Inherits System.Windows.Forms.Form
 
 #Region "Declarations Extensions"

@@ -1,4 +1,4 @@
-Partial Class Form_LanreRio
+Partial Class WelmeMex
     Inherits System.Windows.Forms.Form
 
     Private components As System.ComponentModel.IContainer
@@ -306,5 +306,5 @@ Partial Class Form_LanreRio
     Friend WithEvents Button_NetworkC_Remove As System.Windows.Forms.Button
     Friend WithEvents Button_NetworkC_Add As System.Windows.Forms.Button
     Friend WithEvents ComboBox_Views As System.Windows.Forms.ComboBox
-    Private previousNode As System.Windows.Forms.TreeNode
+    Private strLastClickedNode As System.Windows.Forms.TreeNode
 End Class

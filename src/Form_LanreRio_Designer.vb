@@ -1,4 +1,4 @@
-Partial Class Form_LanreRio
+Partial Class WelmeMex
 	Inherits System.Windows.Forms.Form
 
 End Class
