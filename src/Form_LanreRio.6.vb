@@ -80,6 +80,84 @@ Partial Public Class WelmeMex
         End Try
     End Sub
 
+    Private Sub Button_WMP_Disable_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_WMP_Disable.Click
+        ' *** DESCRIPTION ***
+        ' Remove Windows Media Player's right-click menus
+        ' *** END DESCRIPTION ***
+        Run_REGSVR("regsvr32 /u /s " & Environ("SystemRoot") & "\System32\wmpshell.dll", 6000)
+    End Sub
+    Private Sub Button_WMP_Enable_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_WMP_Enable.Click
+        Run_REGSVR("regsvr32 /s wmpshell.dll", 6000)
+    End Sub
+    Private Sub Button_VideoNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_VideoNew.Click
+        ' *** DESCRIPTION ***
+        ' Stop Explorer from scanning video files for their details
+        ' *** END DESCRIPTION ***
+        If Run_REGSVR("regsvr32 /u /s " & Environ("SystemRoot") & "\System32\shmedia.dll", 3790) Then TextBox_VideoOutput.Text = "Video scanning disabled."
+    End Sub
+    Private Sub Button_VideoDefault_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_VideoDefault.Click
+        If Run_REGSVR("regsvr32 /s shmedia.dll", 3790) Then TextBox_VideoOutput.Text = "Video scanning restored."
+    End Sub
+    Private Function Run_REGSVR(ByVal REGSVR_Command As String, ByVal Last_Build As Integer) As Boolean
+        ' *** DESCRIPTION ***
+        ' (Un)registers a shell extension from XP up to Last_Build; True when regsvr32 was started
+        ' *** END DESCRIPTION ***
+        Dim Operating_System_Integer As Integer = OS_Check()
+        If (Operating_System_Integer < 2600 Or Operating_System_Integer > Last_Build) Then
+            Message_Wrong_OS()
+            Return False
+        End If
+        Try
+            Shell(REGSVR_Command, AppWinStyle.MinimizedFocus)
+            Message_LogOff_Required()
+            Return True
+        Catch ex As Exception
+            Message_Access_Denied()
+            Return False
+        End Try
+    End Function
+    Private Sub Button_SendTo_Remove_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_SendTo_Remove.Click
+        ' *** DESCRIPTION ***
+        ' An empty default value turns a right-click menu handler off; its CLSID turns it back on
+        ' *** END DESCRIPTION ***
+        Set_Shell_Value("AllFilesystemObjects\shellex\ContextMenuHandlers\Send To", "", "", 2600)
+    End Sub
+    Private Sub Button_SendTo_Restore_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_SendTo_Restore.Click
+        Set_Shell_Value("AllFilesystemObjects\shellex\ContextMenuHandlers\Send To", "", "{7BA4C740-9E81-11CF-99D3-00AA004AE837}", 2600)
+    End Sub
+    Private Sub Button_ATI_Remove_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_ATI_Remove.Click
+        Set_Shell_Value("Directory\Background\shellex\ContextMenuHandlers\ACE", "", "", 2600)
+    End Sub
+    Private Sub Button_ATI_Restore_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_ATI_Restore.Click
+        Set_Shell_Value("Directory\Background\shellex\ContextMenuHandlers\ACE", "", "{5E2121EE-0300-11D4-8D3B-444553540000}", 2600)
+    End Sub
+    Private Sub Button_RecycleSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_RecycleSearch.Click
+        ' *** DESCRIPTION ***
+        ' Without "can delete" in its attributes the Recycle Bin offers "Search..." for "Delete"
+        ' *** END DESCRIPTION ***
+        Set_Shell_Value("CLSID\{645FF040-5081-101B-9F08-00AA002F954E}\ShellFolder", "Attributes", &H40000100, 6000)
+    End Sub
+    Private Sub Button_RecycleDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_RecycleDelete.Click
+        Set_Shell_Value("CLSID\{645FF040-5081-101B-9F08-00AA002F954E}\ShellFolder", "Attributes", &H20000160, 6000)
+    End Sub
+    Private Sub Set_Shell_Value(ByVal Key_Path As String, ByVal Value_Name As String, ByVal Value As Object, ByVal First_Build As Integer)
+        ' *** DESCRIPTION ***
+        ' Writes a value of an existing HKCR key, from First_Build up to Vista
+        ' *** END DESCRIPTION ***
+        Dim Operating_System_Integer As Integer = OS_Check()
+        If (Operating_System_Integer < First_Build Or Operating_System_Integer > 6000) Then
+            Message_Wrong_OS()
+            Exit Sub
+        End If
+        Try
+            Dim regKey As RegistryKey = Registry.ClassesRoot.OpenSubKey(Key_Path, True)
+            regKey.SetValue(Value_Name, Value)
+            regKey.Close()
+            Message_LogOff_Required()
+        Catch ex As Exception
+            Message_Access_Denied()
+        End Try
+    End Sub
     Private Sub Link_IZArc_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Link_Zip_IZArc.LinkClicked
         ' *** DESCRIPTION ***
         ' Opens link in browser
