@@ -416,7 +416,7 @@ Partial Public Class WelmeMex
             End Try
 
             Try
-                Registry.CurrentUser.DeleteValue("Software\Microsoft\Windows\CurrentVersion\Explorer\Streams\Settings")
+                Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer\Streams", True).DeleteValue("Settings")
             Catch ex As Exception
             End Try
 

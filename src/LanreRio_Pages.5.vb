@@ -47,7 +47,7 @@ Partial Public Class LanreRio_Pages
                 End Try
                 Try
                     Registry.CurrentUser.DeleteSubKeyTree("Software\Microsoft\Windows\CurrentVersion\Explorer\Streams\Defaults")
-                    Registry.CurrentUser.DeleteValue("Software\Microsoft\Windows\CurrentVersion\Explorer\Streams\Settings")
+                    Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer\Streams", True).DeleteValue("Settings")
                 Catch ex As Exception
                 End Try
 
@@ -109,7 +109,7 @@ Partial Public Class LanreRio_Pages
                 End Try
                 Try
                     Registry.CurrentUser.DeleteSubKeyTree("Software\Microsoft\Windows\CurrentVersion\Explorer\Streams\Defaults")
-                    Registry.CurrentUser.DeleteValue("Software\Microsoft\Windows\CurrentVersion\Explorer\Streams\Settings")
+                    Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer\Streams", True).DeleteValue("Settings")
                 Catch ex As Exception
                 End Try
 
