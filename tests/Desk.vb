@@ -53,7 +53,7 @@ Module Desk
 
     ' Starts the main form as the program does, on the given build and command line.
     Function Start(build As String, ParamArray args As String()) As WelmeMex
-        SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows NT\CurrentVersion", "CurrentBuildNumber", build)
+        Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows NT\CurrentVersion", "CurrentBuildNumber", build)
         GetType(ConsoleApplicationBase).GetProperty("InternalCommandLine", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(My.MyProject.Application, New ReadOnlyCollection(Of String)(args))
         My.MyProject.Forms.WelmeMex = Nothing
         Boxes.Clear()
@@ -70,10 +70,6 @@ Module Desk
         If TypeOf control Is Button Then DirectCast(control, Button).PerformClick() Else control.GetType.GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
         Return Boxes.ToArray()
     End Function
-
-    Sub SetValue(key As String, name As String, value As Object)
-        Registry.SetValue(key, name, value)
-    End Sub
 
     Function GetValue(key As String, name As String) As Object
         Return Registry.GetValue(key, name, Nothing)

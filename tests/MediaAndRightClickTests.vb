@@ -49,7 +49,7 @@ Public Class MediaAndRightClickTests
     Sub AtiMenuIsTurnedOffKeepingItsKeyAndPutBack()
         OnDesk(Sub()
                    Dim ace = "HKEY_CLASSES_ROOT\Directory\Background\shellex\ContextMenuHandlers\ACE"
-                   SetValue(ace, "", "{5E2121EE-0300-11D4-8D3B-444553540000}")
+                   Registry.SetValue(ace, "", "{5E2121EE-0300-11D4-8D3B-444553540000}")
                    Try
                        Dim form = Start("2600")
                        Click(form, "NdRightClick1", form.Button_ATI_Remove)

@@ -102,8 +102,8 @@ Public Class SettingsPagesTests
     <Fact>
     Sub TcpIpSettingsAreLoadedAppliedAndReset()
         OnDesk(Sub()
-                   SetValue(Tcpip, "Tcp1323Opts", 2)
-                   SetValue(Tcpip, "DefaultTTL", 64)
+                   Registry.SetValue(Tcpip, "Tcp1323Opts", 2)
+                   Registry.SetValue(Tcpip, "DefaultTTL", 64)
                    Dim form = Start("2600")
                    Assert.Equal("No", form.ComboBox_Scaling.Text)
                    Assert.Equal("Yes", form.ComboBox_TimeStamping.Text)

@@ -12,11 +12,11 @@ Public Class StartTests
                    Assert.Equal("Windows Vista", form.Label_OS_Ver.Text)
                    Assert.Equal({"NdAbout", "NdVistaUAC", "NdControlPanel", "NdMediaPlayer", "NdRightClick1", "NdFolders1", "NdFolders2", "NdFolders3", "NdExtensions", "NdStartMenu", "NdIE", "NdMail", "NdMoreTools", "NdSystem", "NdLinks"}, Nodes(form))
                    Dim environment = "HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Control\Session Manager\Environment"
-                   SetValue(environment, "PROCESSOR_ARCHITECTURE", "AMD64")
+                   Registry.SetValue(environment, "PROCESSOR_ARCHITECTURE", "AMD64")
                    Try
                        Assert.Contains("NdVistaX64", Nodes(Start("6000")))
                    Finally
-                       SetValue(environment, "PROCESSOR_ARCHITECTURE", "x86")
+                       Registry.SetValue(environment, "PROCESSOR_ARCHITECTURE", "x86")
                    End Try
                End Sub)
     End Sub

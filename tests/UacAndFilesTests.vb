@@ -109,7 +109,7 @@ Public Class UacAndFilesTests
     Sub DebugViewReadsTheFolderViewsOfShellAndShellNoRoam()
         OnDesk(Sub()
                    Dim form = Start("6000", "x")
-                   SetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\Shell", "BagMRU Size", 10000)
+                   Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\Shell", "BagMRU Size", 10000)
                    Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\ShellNoRoam", True).DeleteValue("BagMRU Size", False)
                    Click(form, "NdFolders2", form.Button_Folder_ReadShell)
                    Assert.Equal("Set for " & FormatNumber(10000, 0) & " network views.", form.Text_Folder_Display.Text)
