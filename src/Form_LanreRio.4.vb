@@ -207,6 +207,7 @@ Partial Public Class WelmeMex
             ' CurrentBuildNumber is stored as text and converted to Integer here. A missing key
             ' (Nothing), a missing value or non-numeric text all land in the Catch and leave 0.
             OS_Current_Build_Number = oCurrentVersion.GetValue("CurrentBuildNumber")
+            oCurrentVersion.Close()
 
         Catch ex As Exception
 
@@ -343,6 +344,7 @@ Partial Public Class WelmeMex
             ' not be opened, oVista_ARCH is Nothing, the call throws, and "NO" keeps the 32-bit
             ' path.
             Vista_ARCH = oVista_ARCH.GetValue("PROCESSOR_ARCHITECTURE")
+            oVista_ARCH.Close()
 
         Catch ex As Exception
 

@@ -250,6 +250,7 @@ SkipBlackHole:
             TextBox_TTL.Text = TTLreg
         Catch ex As Exception
         End Try
+        Reg_Key_TCP_Settings?.Close()
         ' Setting the combo boxes above can raise their change handlers and set the marker to 1 or
         ' 2. Clearing it here keeps values just read from being treated as a user edit.
         TextBox_Net_Toggle.Text = "0"
@@ -475,6 +476,7 @@ SkipTcpWindowSize:
         Reg_Key_Delay_Value = Registry.CurrentUser.OpenSubKey("Control Panel\Desktop", True)
         Try
             Reg_Key_Delay_Value.SetValue("MenuShowDelay", DelayValue, RegistryValueKind.String)
+            Reg_Key_Delay_Value.Close()
         Catch ex As Exception
         End Try
 
@@ -484,7 +486,7 @@ SkipTcpWindowSize:
 
 #Region "Get OS Version"
     Private Sub SetupToolTips_OS()
-        Dim toolTip1 As New ToolTip()
+        Static toolTip1 As New ToolTip()
         toolTip1.IsBalloon = True
         toolTip1.AutoPopDelay = 32767
         toolTip1.InitialDelay = 1
@@ -500,7 +502,7 @@ SkipTcpWindowSize:
     Private Sub CheckReadWrite()
         ' Directory Check and Creation
         Dim AppData As String : AppData = Environ$("AppData")
-        Directory.CreateDirectory(AppData + "LanreRio Soft")
+        Directory.CreateDirectory(Path.Combine(AppData, "LanreRio Soft"))
     End Sub
 
     Private Sub CheckSettings()
@@ -516,6 +518,7 @@ SkipTcpWindowSize:
             WinBuild = Reg_Key_WinInfo.GetValue("CurrentBuildNumber")
             WinOwner = Reg_Key_WinInfo.GetValue("RegisteredOwner")
             WinOrg = Reg_Key_WinInfo.GetValue("RegisteredOrganization")
+            Reg_Key_WinInfo.Close()
             AppData = Environ$("AppData")
             UserName = Environ$("UserName")
 

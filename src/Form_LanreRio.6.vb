@@ -208,14 +208,14 @@ Partial Public Class WelmeMex
             ' CreateSubKey opens an existing runas key instead of failing, so adding twice
             ' overwrites the same values.
             regKey = Registry.ClassesRoot.OpenSubKey("*\shell", True)
-            regKey.CreateSubKey("runas")
+            regKey.CreateSubKey("runas").Close()
             regKey.Close()
 
             ' The verb is named runas so Explorer starts the command elevated.
             regKey = Registry.ClassesRoot.OpenSubKey("*\shell\runas", True)
             regKey.SetValue("", "Take Ownership", RegistryValueKind.String)
             regKey.SetValue("NoWorkingDirectory", "", RegistryValueKind.String)
-            regKey.CreateSubKey("command")
+            regKey.CreateSubKey("command").Close()
             regKey.Close()
 
             regKey = Registry.ClassesRoot.OpenSubKey("*\shell\runas\command", True)
@@ -235,13 +235,13 @@ Partial Public Class WelmeMex
 
             Dim regKey As RegistryKey
             regKey = Registry.ClassesRoot.OpenSubKey("Directory\shell", True)
-            regKey.CreateSubKey("runas")
+            regKey.CreateSubKey("runas").Close()
             regKey.Close()
 
             regKey = Registry.ClassesRoot.OpenSubKey("Directory\shell\runas", True)
             regKey.SetValue("", "Take Ownership", RegistryValueKind.String)
             regKey.SetValue("NoWorkingDirectory", "", RegistryValueKind.String)
-            regKey.CreateSubKey("command")
+            regKey.CreateSubKey("command").Close()
             regKey.Close()
 
             regKey = Registry.ClassesRoot.OpenSubKey("Directory\shell\runas\command", True)
@@ -269,10 +269,10 @@ Partial Public Class WelmeMex
         End If
 
         Try
-            ' DeleteSubKeyTree throws when the key is absent, and both deletes share one Try. A
-            ' missing file entry therefore also leaves the directory entry in place.
-            Registry.ClassesRoot.DeleteSubKeyTree("*\shell\runas")
-            Registry.ClassesRoot.DeleteSubKeyTree("Directory\shell\runas")
+            ' With throwOnMissingSubKey False an absent key is no error, so a missing file entry
+            ' does not leave the directory entry in place.
+            Registry.ClassesRoot.DeleteSubKeyTree("*\shell\runas", False)
+            Registry.ClassesRoot.DeleteSubKeyTree("Directory\shell\runas", False)
         Catch ex As Exception
         End Try
 
@@ -580,7 +580,7 @@ Partial Public Class WelmeMex
             regDefaults = Registry.CurrentUser.OpenSubKey("Software\Classes\Local Settings\Software\Microsoft\Windows\Shell", True)
             ' CreateSubKey opens the key if it already exists, so running the fix twice does not
             ' fail here.
-            regDefaults.CreateSubKey("Bags", Microsoft.Win32.RegistryKeyPermissionCheck.Default)
+            regDefaults.CreateSubKey("Bags", Microsoft.Win32.RegistryKeyPermissionCheck.Default).Close()
             regDefaults.Close()
         Catch ex As Exception
             MessageBox.Show("Coulnd't create Bags!")
@@ -590,7 +590,7 @@ Partial Public Class WelmeMex
         ' the later OpenSubKey calls return Nothing and each later step shows its own message.
         Try
             regDefaults = Registry.CurrentUser.OpenSubKey("Software\Classes\Local Settings\Software\Microsoft\Windows\Shell\Bags", True)
-            regDefaults.CreateSubKey("AllFolders", Microsoft.Win32.RegistryKeyPermissionCheck.Default)
+            regDefaults.CreateSubKey("AllFolders", Microsoft.Win32.RegistryKeyPermissionCheck.Default).Close()
             regDefaults.Close()
         Catch ex As Exception
             MessageBox.Show("Couldn't create AllFolders!")
@@ -598,7 +598,7 @@ Partial Public Class WelmeMex
 
         Try
             regDefaults = Registry.CurrentUser.OpenSubKey("Software\Classes\Local Settings\Software\Microsoft\Windows\Shell\Bags\AllFolders", True)
-            regDefaults.CreateSubKey("Shell", Microsoft.Win32.RegistryKeyPermissionCheck.Default)
+            regDefaults.CreateSubKey("Shell", Microsoft.Win32.RegistryKeyPermissionCheck.Default).Close()
             regDefaults.Close()
         Catch ex As Exception
             MessageBox.Show("Couldn't create second Shell!")

@@ -23,6 +23,7 @@ Partial Public Class WelmeMex
         ' GetSubKeyNames on Nothing throws; nothing in this method catches that.
         Dim findReg As RegistryKey = Registry.CurrentUser.OpenSubKey(RegKeyLocation)
         countArray = findReg.GetSubKeyNames()
+        findReg.Close()
         For countOne = 0 To countArray.Length - 1
             ' Lets the form repaint and handle input while a long list of subkeys loads.
             Application.DoEvents()
@@ -146,6 +147,7 @@ Partial Public Class WelmeMex
             Try
                 regkey = Registry.LocalMachine.OpenSubKey _
                     ("Software\Policies\Microsoft", True)
+                regkey.Close()
             Catch ex As Exception
                 MessageBox.Show("Couldn't open base registry key!")
             End Try
@@ -156,14 +158,16 @@ Partial Public Class WelmeMex
                      ("Software\Policies\Microsoft", True)
                 ' CreateSubKey opens the key if it already exists, so clicking again does not fail
                 ' here.
-                regkey.CreateSubKey("Windows NT")
+                regkey.CreateSubKey("Windows NT").Close()
+                regkey.Close()
             Catch ex As Exception
                 MessageBox.Show("Couldn't create 'Windows NT' key!")
             End Try
             Try
                 regkey = Registry.LocalMachine.OpenSubKey _
                     ("Software\Policies\Microsoft\Windows NT", True)
-                regkey.CreateSubKey("Reliability")
+                regkey.CreateSubKey("Reliability").Close()
+                regkey.Close()
             Catch ex As Exception
                 MessageBox.Show("Couldn't create 'Reliability' key!")
             End Try
@@ -173,6 +177,7 @@ Partial Public Class WelmeMex
                 ' With RegistryValueKind.DWord the string "0" is stored as the number 0. A string
                 ' that cannot be converted would throw ArgumentException.
                 regkey.SetValue("ShutdownReasonOn", "0", RegistryValueKind.DWord)
+                regkey.Close()
             Catch ex As Exception
                 MessageBox.Show("Couldn't set 'ShutdownReasonOn' key!")
             End Try
@@ -196,6 +201,8 @@ Partial Public Class WelmeMex
                 regkey.DeleteValue("ShutdownReasonOn")
             Catch ex As Exception
                 'Do Nothing
+            Finally
+                regkey?.Close()
             End Try
         Else
             Message_Wrong_OS()
@@ -310,13 +317,14 @@ Partial Public Class WelmeMex
             ' default identity, e.g. Identities\{X}\Software\Microsoft\Outlook Express\5.0 for an
             ' identity value {X}.
             If OS_Ver = 6000 Then
-                default_identity = regkey_Identities.GetValue("Default User ID")
+                default_identity = regkey_Identities?.GetValue("Default User ID")
                 default_regkey = "Software\Microsoft\Windows Mail"
             Else
-                default_identity = regkey_Identities.GetValue("Default User ID")
+                default_identity = regkey_Identities?.GetValue("Default User ID")
                 default_regkey = "Identities\" & default_identity & _
                     "\Software\Microsoft\Outlook Express\5.0"
             End If
+            regkey_Identities?.Close()
             ' Returns Nothing if the identity key does not exist. SetValue then throws inside the
             ' Try and shows the message.
             regkey = Registry.CurrentUser.OpenSubKey(default_regkey, True)
@@ -324,10 +332,10 @@ Partial Public Class WelmeMex
                 ' "1" is stored as DWORD 1. The Enable button writes 0 instead of deleting the
                 ' value.
                 regkey.SetValue("NoSplash", "1", RegistryValueKind.DWord)
+                regkey.Close()
             Catch ex As Exception
                 MessageBox.Show("Unable to Disable Splash!")
             End Try
-            regkey.Close()
         End If
     End Sub
 
@@ -344,20 +352,21 @@ Partial Public Class WelmeMex
             Dim default_regkey As String
             regkey_Identities = Registry.CurrentUser.OpenSubKey("Identities")
             If OS_Ver = 6000 Then
-                default_identity = regkey_Identities.GetValue("Default User ID")
+                default_identity = regkey_Identities?.GetValue("Default User ID")
                 default_regkey = "Software\Microsoft\Windows Mail"
             Else
-                default_identity = regkey_Identities.GetValue("Default User ID")
+                default_identity = regkey_Identities?.GetValue("Default User ID")
                 default_regkey = "Identities\" & default_identity & _
                     "\Software\Microsoft\Outlook Express\5.0"
             End If
+            regkey_Identities?.Close()
             regkey = Registry.CurrentUser.OpenSubKey(default_regkey, True)
             Try
                 regkey.SetValue("NoSplash", "0", RegistryValueKind.DWord)
+                regkey.Close()
             Catch ex As Exception
                 MessageBox.Show("Unable to Re-Enable Splash")
             End Try
-            regkey.Close()
         End If
     End Sub
 #End Region
@@ -376,8 +385,9 @@ Partial Public Class WelmeMex
                 ' CreateSubKey just opens keys that are already present.
                 regkey = Registry.CurrentUser.OpenSubKey _
                         ("Software\Microsoft\Internet Explorer\", True)
-                regkey.CreateSubKey("Toolbar")
-                regkey.CreateSubKey("Toolbar\WebBrowser")
+                regkey.CreateSubKey("Toolbar").Close()
+                regkey.CreateSubKey("Toolbar\WebBrowser").Close()
+                regkey.Close()
             Catch ex As Exception
                 MessageBox.Show("Unable to create and open WebBrowser key!")
             End Try
@@ -387,10 +397,10 @@ Partial Public Class WelmeMex
             Try
                 'generate the dword registry key
                 regkey.SetValue("ITBar7Position", "1", RegistryValueKind.DWord)
+                regkey.Close()
             Catch ex As Exception
                 MessageBox.Show("Unable to Change IE Menu position key!")
             End Try
-            regkey.Close()
         End If
     End Sub
 
@@ -405,8 +415,9 @@ Partial Public Class WelmeMex
             Try
                 regkey = Registry.CurrentUser.OpenSubKey _
                         ("Software\Microsoft\Internet Explorer\", True)
-                regkey.CreateSubKey("Toolbar")
-                regkey.CreateSubKey("Toolbar\WebBrowser")
+                regkey.CreateSubKey("Toolbar").Close()
+                regkey.CreateSubKey("Toolbar\WebBrowser").Close()
+                regkey.Close()
             Catch ex As Exception
                 MessageBox.Show("Unable to create and open WebBrowser key!")
             End Try
@@ -416,10 +427,10 @@ Partial Public Class WelmeMex
             Try
                 'generate the dword registry key
                 regkey.SetValue("ITBar7Position", "0", RegistryValueKind.DWord)
+                regkey.Close()
             Catch ex As Exception
                 MessageBox.Show("Unable to Change IE Menu position key!")
             End Try
-            regkey.Close()
         End If
     End Sub
 

@@ -30,6 +30,7 @@ Public Class LanreRio_Functions
             ' (OpenSubKey gives Nothing) or a non-numeric value throws here, which shows the
             ' warning and closes the form.
             Windows_9x = Windows_NT_NT_Key.GetValue("CurrentBuildNumber")
+            Windows_NT_NT_Key.Close()
 
         Catch ex As Exception
             MessageBox.Show("Unable to read the Windows NT Build Number!", "LanreRio Tweaker", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -43,6 +44,7 @@ Public Class LanreRio_Functions
 
             Windows_NT_NT_Key = Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows NT\CurrentVersion")
             Windows_9x = Windows_NT_NT_Key.GetValue("CurrentBuildNumber")
+            Windows_NT_NT_Key.Close()
             ' Builds 7100 through 7600 all report as 7600, so callers can test one number for that
             ' range. For example, 7100 becomes 7600, while 7601 stays 7601.
             If Windows_9x >= 7100 And Windows_9x <= 7600 Then
@@ -85,6 +87,7 @@ Public Class LanreRio_Functions
             Dim Vista_Version_Check As String = Nothing
             Product_Key = Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows NT\CurrentVersion")
             Vista_Version_Check = Product_Key.GetValue("ProductName")
+            Product_Key.Close()
             If Vista_Version_Check.Contains("2008") Or Vista_Version_Check.Contains("2003") Or Vista_Version_Check.Contains("2008 R2") Then
                 Vista_Version = "Server"
 
@@ -168,6 +171,7 @@ Public Class LanreRio_Functions
         Dim Computer_View As String = "NO"
         Try
             Computer_View = Win_NT_Key.GetValue("PROCESSOR_ARCHITECTURE")
+            Win_NT_Key.Close()
 
         Catch ex As Exception
 
@@ -371,6 +375,7 @@ Public Class LanreRio_Functions
         Try
             System_Key = Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows NT\CurrentVersion\Multimedia\SystemProfile")
             Sys44Num = System_Key.GetValue("NetworkThrottlingIndex")
+            System_Key.Close()
             LanreRio_Pages.TextBox_NetThrot.Text = Sys44Num
         Catch ex As Exception
         End Try
@@ -457,6 +462,7 @@ Public Class LanreRio_Functions
         Try
             System_Key = Registry.CurrentUser.OpenSubKey("Control Panel\Desktop")
             Sys44Num = System_Key.GetValue("MenuShowDelay")
+            System_Key.Close()
             LanreRio_Pages.TextBox_Menu.Text = Sys44Num
         Catch ex As Exception
         End Try
@@ -492,6 +498,7 @@ Public Class LanreRio_Functions
         Try
             System_Key = Registry.CurrentUser.OpenSubKey("Control Panel\Mouse")
             Sys44Num = System_Key.GetValue("MouseHoverTime")
+            System_Key.Close()
             LanreRio_Pages.TextBox_MouseHover_Value.Text = Sys44Num
         Catch ex As Exception
         End Try

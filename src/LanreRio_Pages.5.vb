@@ -55,13 +55,13 @@ Partial Public Class LanreRio_Pages
                 ' here with a null reference and lands in the outer Catch. Each level is created
                 ' before it is opened because the tree may have just been deleted.
                 regkey = Registry.CurrentUser.OpenSubKey("Software\Classes\Local Settings\Software\Microsoft\Windows\Shell", True)
-                regkey.CreateSubKey("Bags", RegistryKeyPermissionCheck.Default)
+                regkey.CreateSubKey("Bags", RegistryKeyPermissionCheck.Default).Close()
                 regkey.Close()
                 regkey = Registry.CurrentUser.OpenSubKey("Software\Classes\Local Settings\Software\Microsoft\Windows\Shell\Bags", True)
-                regkey.CreateSubKey("AllFolders", RegistryKeyPermissionCheck.Default)
+                regkey.CreateSubKey("AllFolders", RegistryKeyPermissionCheck.Default).Close()
                 regkey.Close()
                 regkey = Registry.CurrentUser.OpenSubKey("Software\Classes\Local Settings\Software\Microsoft\Windows\Shell\Bags\AllFolders", True)
-                regkey.CreateSubKey("Shell", RegistryKeyPermissionCheck.Default)
+                regkey.CreateSubKey("Shell", RegistryKeyPermissionCheck.Default).Close()
                 regkey.Close()
 
                 regkey = Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", True)
@@ -114,13 +114,13 @@ Partial Public Class LanreRio_Pages
                 End Try
 
                 regkey = Registry.CurrentUser.OpenSubKey("Software\Classes\Local Settings\Software\Microsoft\Windows\Shell", True)
-                regkey.CreateSubKey("Bags", RegistryKeyPermissionCheck.Default)
+                regkey.CreateSubKey("Bags", RegistryKeyPermissionCheck.Default).Close()
                 regkey.Close()
                 regkey = Registry.CurrentUser.OpenSubKey("Software\Classes\Local Settings\Software\Microsoft\Windows\Shell\Bags", True)
-                regkey.CreateSubKey("AllFolders", RegistryKeyPermissionCheck.Default)
+                regkey.CreateSubKey("AllFolders", RegistryKeyPermissionCheck.Default).Close()
                 regkey.Close()
                 regkey = Registry.CurrentUser.OpenSubKey("Software\Classes\Local Settings\Software\Microsoft\Windows\Shell\Bags\AllFolders", True)
-                regkey.CreateSubKey("Shell", RegistryKeyPermissionCheck.Default)
+                regkey.CreateSubKey("Shell", RegistryKeyPermissionCheck.Default).Close()
                 regkey.Close()
 
                 regkey = Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer\Advanced", True)
@@ -322,33 +322,32 @@ Partial Public Class LanreRio_Pages
                 ' still reports success.
                 Select Case localstring
                     Case Is = ("en-US")
-                        ' DeleteValue without a second argument throws when the value is absent.
-                        ' The empty Catch then shows no message, and any deletions already done
-                        ' remain.
-                        regkey.DeleteValue(regdir & "\Globalization\MCT\MCT-AU\Theme\AU.theme")
-                        regkey.DeleteValue(regdir & "\Globalization\MCT\MCT-CA\Theme\CA.theme")
-                        regkey.DeleteValue(regdir & "\Globalization\MCT\MCT-GB\Theme\GB.theme")
-                        regkey.DeleteValue(regdir & "\Globalization\MCT\MCT-ZA\Theme\ZA.theme")
+                        ' With throwOnMissingValue False a value that is already absent is no
+                        ' error, so disabling twice still deletes the rest.
+                        regkey.DeleteValue(regdir & "\Globalization\MCT\MCT-AU\Theme\AU.theme", False)
+                        regkey.DeleteValue(regdir & "\Globalization\MCT\MCT-CA\Theme\CA.theme", False)
+                        regkey.DeleteValue(regdir & "\Globalization\MCT\MCT-GB\Theme\GB.theme", False)
+                        regkey.DeleteValue(regdir & "\Globalization\MCT\MCT-ZA\Theme\ZA.theme", False)
                     Case Is = ("en-AU")
-                        regkey.DeleteValue(regdir & "\Globalization\MCT\MCT-US\Theme\US.theme")
-                        regkey.DeleteValue(regdir & "\Globalization\MCT\MCT-CA\Theme\CA.theme")
-                        regkey.DeleteValue(regdir & "\Globalization\MCT\MCT-GB\Theme\GB.theme")
-                        regkey.DeleteValue(regdir & "\Globalization\MCT\MCT-ZA\Theme\ZA.theme")
+                        regkey.DeleteValue(regdir & "\Globalization\MCT\MCT-US\Theme\US.theme", False)
+                        regkey.DeleteValue(regdir & "\Globalization\MCT\MCT-CA\Theme\CA.theme", False)
+                        regkey.DeleteValue(regdir & "\Globalization\MCT\MCT-GB\Theme\GB.theme", False)
+                        regkey.DeleteValue(regdir & "\Globalization\MCT\MCT-ZA\Theme\ZA.theme", False)
                     Case Is = ("en-CA")
-                        regkey.DeleteValue(regdir & "\Globalization\MCT\MCT-AU\Theme\AU.theme")
-                        regkey.DeleteValue(regdir & "\Globalization\MCT\MCT-US\Theme\US.theme")
-                        regkey.DeleteValue(regdir & "\Globalization\MCT\MCT-GB\Theme\GB.theme")
-                        regkey.DeleteValue(regdir & "\Globalization\MCT\MCT-ZA\Theme\ZA.theme")
+                        regkey.DeleteValue(regdir & "\Globalization\MCT\MCT-AU\Theme\AU.theme", False)
+                        regkey.DeleteValue(regdir & "\Globalization\MCT\MCT-US\Theme\US.theme", False)
+                        regkey.DeleteValue(regdir & "\Globalization\MCT\MCT-GB\Theme\GB.theme", False)
+                        regkey.DeleteValue(regdir & "\Globalization\MCT\MCT-ZA\Theme\ZA.theme", False)
                     Case Is = ("en-GB")
-                        regkey.DeleteValue(regdir & "\Globalization\MCT\MCT-AU\Theme\AU.theme")
-                        regkey.DeleteValue(regdir & "\Globalization\MCT\MCT-CA\Theme\CA.theme")
-                        regkey.DeleteValue(regdir & "\Globalization\MCT\MCT-US\Theme\US.theme")
-                        regkey.DeleteValue(regdir & "\Globalization\MCT\MCT-ZA\Theme\ZA.theme")
+                        regkey.DeleteValue(regdir & "\Globalization\MCT\MCT-AU\Theme\AU.theme", False)
+                        regkey.DeleteValue(regdir & "\Globalization\MCT\MCT-CA\Theme\CA.theme", False)
+                        regkey.DeleteValue(regdir & "\Globalization\MCT\MCT-US\Theme\US.theme", False)
+                        regkey.DeleteValue(regdir & "\Globalization\MCT\MCT-ZA\Theme\ZA.theme", False)
                     Case Is = ("en-ZA")
-                        regkey.DeleteValue(regdir & "\Globalization\MCT\MCT-AU\Theme\AU.theme")
-                        regkey.DeleteValue(regdir & "\Globalization\MCT\MCT-CA\Theme\CA.theme")
-                        regkey.DeleteValue(regdir & "\Globalization\MCT\MCT-GB\Theme\GB.theme")
-                        regkey.DeleteValue(regdir & "\Globalization\MCT\MCT-US\Theme\US.theme")
+                        regkey.DeleteValue(regdir & "\Globalization\MCT\MCT-AU\Theme\AU.theme", False)
+                        regkey.DeleteValue(regdir & "\Globalization\MCT\MCT-CA\Theme\CA.theme", False)
+                        regkey.DeleteValue(regdir & "\Globalization\MCT\MCT-GB\Theme\GB.theme", False)
+                        regkey.DeleteValue(regdir & "\Globalization\MCT\MCT-US\Theme\US.theme", False)
                 End Select
 
                 regkey.Close()
@@ -356,7 +355,7 @@ Partial Public Class LanreRio_Pages
                 WelmeMex.Message_Status_Success()
                 MessageBox.Show("You need to close and re-open the Personalization window to see the changes!")
             Catch ex As Exception
-
+                WelmeMex.Message_Status_Fail()
             End Try
         End If
     End Sub

@@ -16,7 +16,7 @@ Partial Public Class LanreRio_Pages
                     Dim envWinDir As String = Nothing
                     envWinDir = Environ("WinDir")
                     ' OpenSubKey returns Nothing when the key is missing. The first DeleteValue
-                    ' then throws, and the empty Catch hides it.
+                    ' then throws, and the Catch shows the fail message.
                     tKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Explorer\Wallpapers\KnownFolders\0\Windows Wallpapers\MergeFolders", True)
 
                     ' Each of the five locales keeps its own MCT wallpaper folder and deletes the
@@ -24,38 +24,38 @@ Partial Public Class LanreRio_Pages
                     ' C:\Windows, the first one is C:\Windows\Globalization\MCT\MCT-AU\Wallpaper.
                     Select Case tLOS
                         Case "en-US"
-                            ' DeleteValue throws when the name is absent. One missing folder entry
-                            ' therefore skips the remaining deletes and the success message, and
-                            ' the empty Catch shows nothing.
-                            tKey.DeleteValue(envWinDir & "\Globalization\MCT\MCT-AU\Wallpaper")
-                            tKey.DeleteValue(envWinDir & "\Globalization\MCT\MCT-CA\Wallpaper")
-                            tKey.DeleteValue(envWinDir & "\Globalization\MCT\MCT-GB\Wallpaper")
-                            tKey.DeleteValue(envWinDir & "\Globalization\MCT\MCT-ZA\Wallpaper")
+                            ' With throwOnMissingValue False a folder entry that is already absent
+                            ' is no error, so the remaining deletes still run.
+                            tKey.DeleteValue(envWinDir & "\Globalization\MCT\MCT-AU\Wallpaper", False)
+                            tKey.DeleteValue(envWinDir & "\Globalization\MCT\MCT-CA\Wallpaper", False)
+                            tKey.DeleteValue(envWinDir & "\Globalization\MCT\MCT-GB\Wallpaper", False)
+                            tKey.DeleteValue(envWinDir & "\Globalization\MCT\MCT-ZA\Wallpaper", False)
                         Case "en-AU"
-                            tKey.DeleteValue(envWinDir & "\Globalization\MCT\MCT-US\Wallpaper")
-                            tKey.DeleteValue(envWinDir & "\Globalization\MCT\MCT-CA\Wallpaper")
-                            tKey.DeleteValue(envWinDir & "\Globalization\MCT\MCT-GB\Wallpaper")
-                            tKey.DeleteValue(envWinDir & "\Globalization\MCT\MCT-ZA\Wallpaper")
+                            tKey.DeleteValue(envWinDir & "\Globalization\MCT\MCT-US\Wallpaper", False)
+                            tKey.DeleteValue(envWinDir & "\Globalization\MCT\MCT-CA\Wallpaper", False)
+                            tKey.DeleteValue(envWinDir & "\Globalization\MCT\MCT-GB\Wallpaper", False)
+                            tKey.DeleteValue(envWinDir & "\Globalization\MCT\MCT-ZA\Wallpaper", False)
                         Case "en-CA"
-                            tKey.DeleteValue(envWinDir & "\Globalization\MCT\MCT-AU\Wallpaper")
-                            tKey.DeleteValue(envWinDir & "\Globalization\MCT\MCT-US\Wallpaper")
-                            tKey.DeleteValue(envWinDir & "\Globalization\MCT\MCT-GB\Wallpaper")
-                            tKey.DeleteValue(envWinDir & "\Globalization\MCT\MCT-ZA\Wallpaper")
+                            tKey.DeleteValue(envWinDir & "\Globalization\MCT\MCT-AU\Wallpaper", False)
+                            tKey.DeleteValue(envWinDir & "\Globalization\MCT\MCT-US\Wallpaper", False)
+                            tKey.DeleteValue(envWinDir & "\Globalization\MCT\MCT-GB\Wallpaper", False)
+                            tKey.DeleteValue(envWinDir & "\Globalization\MCT\MCT-ZA\Wallpaper", False)
                         Case "en-GB"
-                            tKey.DeleteValue(envWinDir & "\Globalization\MCT\MCT-AU\Wallpaper")
-                            tKey.DeleteValue(envWinDir & "\Globalization\MCT\MCT-CA\Wallpaper")
-                            tKey.DeleteValue(envWinDir & "\Globalization\MCT\MCT-US\Wallpaper")
-                            tKey.DeleteValue(envWinDir & "\Globalization\MCT\MCT-ZA\Wallpaper")
+                            tKey.DeleteValue(envWinDir & "\Globalization\MCT\MCT-AU\Wallpaper", False)
+                            tKey.DeleteValue(envWinDir & "\Globalization\MCT\MCT-CA\Wallpaper", False)
+                            tKey.DeleteValue(envWinDir & "\Globalization\MCT\MCT-US\Wallpaper", False)
+                            tKey.DeleteValue(envWinDir & "\Globalization\MCT\MCT-ZA\Wallpaper", False)
                         Case "en-ZA"
-                            tKey.DeleteValue(envWinDir & "\Globalization\MCT\MCT-AU\Wallpaper")
-                            tKey.DeleteValue(envWinDir & "\Globalization\MCT\MCT-CA\Wallpaper")
-                            tKey.DeleteValue(envWinDir & "\Globalization\MCT\MCT-GB\Wallpaper")
-                            tKey.DeleteValue(envWinDir & "\Globalization\MCT\MCT-US\Wallpaper")
+                            tKey.DeleteValue(envWinDir & "\Globalization\MCT\MCT-AU\Wallpaper", False)
+                            tKey.DeleteValue(envWinDir & "\Globalization\MCT\MCT-CA\Wallpaper", False)
+                            tKey.DeleteValue(envWinDir & "\Globalization\MCT\MCT-GB\Wallpaper", False)
+                            tKey.DeleteValue(envWinDir & "\Globalization\MCT\MCT-US\Wallpaper", False)
                     End Select
                     tKey.Close()
                     WelmeMex.Message_Status_Success()
                     MessageBox.Show("You need to close and re-open the Personalization window to see the changes!")
                 Catch ex As Exception
+                    WelmeMex.Message_Status_Fail()
                 End Try
         End Select
     End Sub
@@ -110,11 +110,11 @@ Partial Public Class LanreRio_Pages
                 ' CreateSubKey opens a key that already exists, so repeated clicks do no harm.
                 ' Errors here are ignored and surface at the OpenSubKey below as a fail message.
                 Try
-                    Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Microsoft\Windows\CurrentVersion\Policies")
+                    Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Microsoft\Windows\CurrentVersion\Policies").Close()
                 Catch ex As Exception
                 End Try
                 Try
-                    Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Microsoft\Windows\CurrentVersion\Policies\Explorer")
+                    Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Microsoft\Windows\CurrentVersion\Policies\Explorer").Close()
                 Catch ex As Exception
                 End Try
                 Try
@@ -155,11 +155,11 @@ Partial Public Class LanreRio_Pages
             Case Else
 
                 Try
-                    Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Microsoft\Windows\CurrentVersion\Policies")
+                    Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Microsoft\Windows\CurrentVersion\Policies").Close()
                 Catch ex As Exception
                 End Try
                 Try
-                    Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Microsoft\Windows\CurrentVersion\Policies\Explorer")
+                    Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Microsoft\Windows\CurrentVersion\Policies\Explorer").Close()
                 Catch ex As Exception
                 End Try
                 Try
@@ -313,8 +313,9 @@ Partial Public Class LanreRio_Pages
                     tKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Internet Explorer\", True)
                     ' Both levels are created so the writable open of Toolbar\WebBrowser below
                     ' finds the key. They are opened again if they already exist.
-                    tKey.CreateSubKey("Toolbar")
-                    tKey.CreateSubKey("Toolbar\WebBrowser")
+                    tKey.CreateSubKey("Toolbar").Close()
+                    tKey.CreateSubKey("Toolbar\WebBrowser").Close()
+                    tKey.Close()
                     tKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Internet Explorer\Toolbar\WebBrowser", True)
                     ' 1 here and 0 in the reset button are the only two values these buttons
                     ' write.
@@ -334,8 +335,9 @@ Partial Public Class LanreRio_Pages
                 Try
                     Dim tKey As Microsoft.Win32.RegistryKey
                     tKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Internet Explorer\", True)
-                    tKey.CreateSubKey("Toolbar")
-                    tKey.CreateSubKey("Toolbar\WebBrowser")
+                    tKey.CreateSubKey("Toolbar").Close()
+                    tKey.CreateSubKey("Toolbar\WebBrowser").Close()
+                    tKey.Close()
                     tKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Internet Explorer\Toolbar\WebBrowser", True)
                     tKey.SetValue("ITBar7Position", "0", Microsoft.Win32.RegistryValueKind.DWord)
                     tKey.Close()

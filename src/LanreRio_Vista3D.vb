@@ -44,9 +44,12 @@ Public Class LanreRio_Vista3D
             p.StartInfo.WindowStyle = ProcessWindowStyle.Minimized
             p.StartInfo.WindowStyle = ProcessWindowStyle.Hidden
             p.Start()
-            ' Blocks the UI thread until winsat exits, so the form cannot respond while the demo
-            ' runs.
-            p.WaitForExit()
+            ' Waits for winsat to exit while the form keeps painting and handling input, so the
+            ' disabled buttons show and drop the clicks made while the demo runs.
+            Do Until p.WaitForExit(100)
+                Application.DoEvents()
+            Loop
+            p.Close()
         Catch ex As Exception
         End Try
         Return Nothing
@@ -70,7 +73,10 @@ Public Class LanreRio_Vista3D
             p.StartInfo.WindowStyle = ProcessWindowStyle.Minimized
             p.StartInfo.WindowStyle = ProcessWindowStyle.Hidden
             p.Start()
-            p.WaitForExit()
+            Do Until p.WaitForExit(100)
+                Application.DoEvents()
+            Loop
+            p.Close()
         Catch ex As Exception
         End Try
         Return Nothing

@@ -104,8 +104,16 @@ Public Class ControlPanelAndUacTests
                    Click(form, "NdVistaUAC", form.PictureBox_UAC)
                    Dim vista3D = Application.OpenForms.OfType(Of LanreRio_Vista3D).Single()
                    Assert.True(vista3D.Visible)
+                   Dim enabledWhileRunning As New List(Of Boolean)
+                   Dim watch As New Timer With {.Interval = 100}
+                   AddHandler watch.Tick, Sub() enabledWhileRunning.Add(vista3D.Button_3D_Aurora.Enabled Or vista3D.Button_3D_Bubbles.Enabled)
+                   watch.Start()
                    vista3D.Button_3D_Aurora.PerformClick()
+                   watch.Stop()
                    Assert.True(StandIn("winsat.exe  aurora"))
+                   Assert.NotEmpty(enabledWhileRunning)
+                   Assert.DoesNotContain(True, enabledWhileRunning)
+                   Assert.True(vista3D.Button_3D_Aurora.Enabled)
                    vista3D.Close()
                End Sub)
     End Sub

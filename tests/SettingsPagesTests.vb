@@ -96,6 +96,21 @@ Public Class SettingsPagesTests
                    Click(form, "NdMail", form.Button_OE_Splash_Enable)
                    Assert.Equal(0, GetValue(outlookExpress, "NoSplash"))
                    Assert.Empty(Boxes)
+                   Dim identity = GetValue("HKEY_CURRENT_USER\Identities", "Default User ID")
+                   Registry.SetValue("HKEY_CURRENT_USER\Identities", "Default User ID", "{none}")
+                   Assert.Single(Click(form, "NdMail", form.Button_OE_Splash_Disable))
+                   Assert.Single(Click(form, "NdMail", form.Button_OE_Splash_Enable))
+                   Registry.CurrentUser.DeleteSubKeyTree("Identities")
+                   Try
+                       form = Start("6000")
+                       Assert.Empty(Click(form, "NdMail", form.Button_OE_Splash_Disable))
+                       Assert.Equal(1, GetValue(windowsMail, "NoSplash"))
+                       Assert.Empty(Click(form, "NdMail", form.Button_OE_Splash_Enable))
+                       Assert.Equal(0, GetValue(windowsMail, "NoSplash"))
+                   Finally
+                       Registry.CurrentUser.CreateSubKey(outlookExpress.Substring("HKEY_CURRENT_USER\".Length)).Close()
+                       Registry.SetValue("HKEY_CURRENT_USER\Identities", "Default User ID", identity)
+                   End Try
                End Sub)
     End Sub
 
