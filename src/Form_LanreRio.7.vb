@@ -147,7 +147,7 @@ Partial Public Class WelmeMex
             Try
                 regkey = Registry.LocalMachine.OpenSubKey _
                     ("Software\Policies\Microsoft", True)
-                regkey.Close()
+                regkey?.Close()
             Catch ex As Exception
                 MessageBox.Show("Couldn't open base registry key!")
             End Try
