@@ -2,7 +2,7 @@ Partial Class WelmeMex
     Inherits System.Windows.Forms.Form
 
     Private components As System.ComponentModel.IContainer
-    'Define all items that will be used for Form_LanreRio.
+    'Define all items that will be used for WelmeMex.
     Friend WithEvents Link_Folder As System.Windows.Forms.LinkLabel
     Friend WithEvents Button_Folder_Reset As System.Windows.Forms.Button
     Friend WithEvents Button_Folder_Apply As System.Windows.Forms.Button

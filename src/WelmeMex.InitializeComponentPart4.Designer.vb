@@ -558,7 +558,7 @@ Partial Public Class WelmeMex
         Me._Panel_Pages.Size = New System.Drawing.Size(364, 395)
         Me._Panel_Pages.TabIndex = 17
         '
-        'Form_LanreRio
+        'WelmeMex
         '
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 14)
         Me.AutoSize = True
@@ -570,7 +570,7 @@ Partial Public Class WelmeMex
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.MaximizeBox = False
-        Me.Name = "Form_LanreRio"
+        Me.Name = "WelmeMex"
         Me.SizeGripStyle = System.Windows.Forms.SizeGripStyle.Hide
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "LanreRio Tweaker"

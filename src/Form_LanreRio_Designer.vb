@@ -1,4 +1,0 @@
-Partial Class WelmeMex
-	Inherits System.Windows.Forms.Form
-
-End Class

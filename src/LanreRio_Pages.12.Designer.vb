@@ -1,4 +1,0 @@
-Partial Class LanreRio_Pages
-    Inherits System.Windows.Forms.Form
-
-End Class
