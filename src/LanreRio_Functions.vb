@@ -371,31 +371,31 @@ Public Class LanreRio_Functions
     Public Function Check_VistaSP1_Net_Throt()
 
         Dim System_Key As Microsoft.Win32.RegistryKey
-        Dim Sys44Num As String = Nothing
+        Dim Value_Read As String = Nothing
         Try
             System_Key = Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows NT\CurrentVersion\Multimedia\SystemProfile")
-            Sys44Num = System_Key.GetValue("NetworkThrottlingIndex")
+            Value_Read = System_Key.GetValue("NetworkThrottlingIndex")
             System_Key.Close()
-            LanreRio_Pages.TextBox_NetThrot.Text = Sys44Num
+            LanreRio_Pages.TextBox_NetThrot.Text = Value_Read
         Catch ex As Exception
         End Try
-        If Sys44Num = "10" Then
+        If Value_Read = "10" Then
             LanreRio_Pages.ComboBox_SP1_NetThrot.Text = "10% (Vista Default)"
-        ElseIf Sys44Num = "20" Then
+        ElseIf Value_Read = "20" Then
             LanreRio_Pages.ComboBox_SP1_NetThrot.Text = "20%"
-        ElseIf Sys44Num = "30" Then
+        ElseIf Value_Read = "30" Then
             LanreRio_Pages.ComboBox_SP1_NetThrot.Text = "30%"
-        ElseIf Sys44Num = "40" Then
+        ElseIf Value_Read = "40" Then
             LanreRio_Pages.ComboBox_SP1_NetThrot.Text = "40%"
-        ElseIf Sys44Num = "50" Then
+        ElseIf Value_Read = "50" Then
             LanreRio_Pages.ComboBox_SP1_NetThrot.Text = "50%"
-        ElseIf Sys44Num = "60" Then
+        ElseIf Value_Read = "60" Then
             LanreRio_Pages.ComboBox_SP1_NetThrot.Text = "60%"
-        ElseIf Sys44Num = "70" Then
+        ElseIf Value_Read = "70" Then
             LanreRio_Pages.ComboBox_SP1_NetThrot.Text = "70%"
-        ElseIf Sys44Num = "80" Then
+        ElseIf Value_Read = "80" Then
             LanreRio_Pages.ComboBox_SP1_NetThrot.Text = "80%"
-        ElseIf Sys44Num = "90" Then
+        ElseIf Value_Read = "90" Then
             LanreRio_Pages.ComboBox_SP1_NetThrot.Text = "90%"
         Else
             LanreRio_Pages.ComboBox_SP1_NetThrot.Text = "10% (Vista Default)"
@@ -458,29 +458,29 @@ Public Class LanreRio_Functions
     Public Function Check_StartMenu_Delay()
 
         Dim System_Key As Microsoft.Win32.RegistryKey
-        Dim Sys44Num As String = Nothing
+        Dim Value_Read As String = Nothing
         Try
             System_Key = Registry.CurrentUser.OpenSubKey("Control Panel\Desktop")
-            Sys44Num = System_Key.GetValue("MenuShowDelay")
+            Value_Read = System_Key.GetValue("MenuShowDelay")
             System_Key.Close()
-            LanreRio_Pages.TextBox_Menu.Text = Sys44Num
+            LanreRio_Pages.TextBox_Menu.Text = Value_Read
         Catch ex As Exception
         End Try
-        If Sys44Num = "0" Then
+        If Value_Read = "0" Then
             LanreRio_Pages.ComboBox_Delay.Text = "0ms - No Delay"
-        ElseIf Sys44Num = "50" Then
+        ElseIf Value_Read = "50" Then
             LanreRio_Pages.ComboBox_Delay.Text = "50ms"
-        ElseIf Sys44Num = "100" Then
+        ElseIf Value_Read = "100" Then
             LanreRio_Pages.ComboBox_Delay.Text = "100ms"
-        ElseIf Sys44Num = "200" Then
+        ElseIf Value_Read = "200" Then
             LanreRio_Pages.ComboBox_Delay.Text = "200ms"
-        ElseIf Sys44Num = "500" Then
+        ElseIf Value_Read = "500" Then
             LanreRio_Pages.ComboBox_Delay.Text = "500ms"
-        ElseIf Sys44Num = "750" Then
+        ElseIf Value_Read = "750" Then
             LanreRio_Pages.ComboBox_Delay.Text = "750ms"
-        ElseIf Sys44Num = "1000" Then
+        ElseIf Value_Read = "1000" Then
             LanreRio_Pages.ComboBox_Delay.Text = "1000ms - 1 Second"
-        ElseIf Sys44Num = "5000" Then
+        ElseIf Value_Read = "5000" Then
             LanreRio_Pages.ComboBox_Delay.Text = "5000ms - 5 Seconds"
 
         Else
@@ -494,29 +494,29 @@ Public Class LanreRio_Functions
     Public Function Check_MouseHover_Delay()
 
         Dim System_Key As Microsoft.Win32.RegistryKey
-        Dim Sys44Num As String = Nothing
+        Dim Value_Read As String = Nothing
         Try
             System_Key = Registry.CurrentUser.OpenSubKey("Control Panel\Mouse")
-            Sys44Num = System_Key.GetValue("MouseHoverTime")
+            Value_Read = System_Key.GetValue("MouseHoverTime")
             System_Key.Close()
-            LanreRio_Pages.TextBox_MouseHover_Value.Text = Sys44Num
+            LanreRio_Pages.TextBox_MouseHover_Value.Text = Value_Read
         Catch ex As Exception
         End Try
-        If Sys44Num = "0" Then
+        If Value_Read = "0" Then
             LanreRio_Pages.ComboBox_MouseHover.Text = "0ms - No Delay"
-        ElseIf Sys44Num = "50" Then
+        ElseIf Value_Read = "50" Then
             LanreRio_Pages.ComboBox_MouseHover.Text = "50ms"
-        ElseIf Sys44Num = "100" Then
+        ElseIf Value_Read = "100" Then
             LanreRio_Pages.ComboBox_MouseHover.Text = "100ms"
-        ElseIf Sys44Num = "200" Then
+        ElseIf Value_Read = "200" Then
             LanreRio_Pages.ComboBox_MouseHover.Text = "200ms"
-        ElseIf Sys44Num = "500" Then
+        ElseIf Value_Read = "500" Then
             LanreRio_Pages.ComboBox_MouseHover.Text = "500ms"
-        ElseIf Sys44Num = "750" Then
+        ElseIf Value_Read = "750" Then
             LanreRio_Pages.ComboBox_MouseHover.Text = "750ms"
-        ElseIf Sys44Num = "1000" Then
+        ElseIf Value_Read = "1000" Then
             LanreRio_Pages.ComboBox_MouseHover.Text = "1000ms - 1 Second"
-        ElseIf Sys44Num = "5000" Then
+        ElseIf Value_Read = "5000" Then
             LanreRio_Pages.ComboBox_MouseHover.Text = "5000ms - 5 Seconds"
 
         Else

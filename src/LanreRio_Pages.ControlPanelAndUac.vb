@@ -50,13 +50,13 @@ Partial Public Class LanreRio_Pages
             'Begin Try Statement
             Try
 
-                Dim Vt1 As RegistryKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Policies\System", True)
+                Dim key As RegistryKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Policies\System", True)
                 ' The string "0" becomes DWORD 0. On and Off differ only in this value, 0 versus
                 ' 1.
-                Vt1.SetValue("PromptOnSecureDesktop", "0", Microsoft.Win32.RegistryValueKind.DWord)
+                key.SetValue("PromptOnSecureDesktop", "0", Microsoft.Win32.RegistryValueKind.DWord)
 
                 'Close Open Keys
-                Vt1.Close()
+                key.Close()
 
                 'Report Successful Operation
                 My.Forms.WelmeMex.Message_Status_Success()
@@ -86,11 +86,11 @@ Partial Public Class LanreRio_Pages
             Try
 
                 ' The same key and value as Off, here set to 1.
-                Dim Vt1 As RegistryKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Policies\System", True)
-                Vt1.SetValue("PromptOnSecureDesktop", "1", Microsoft.Win32.RegistryValueKind.DWord)
+                Dim key As RegistryKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Policies\System", True)
+                key.SetValue("PromptOnSecureDesktop", "1", Microsoft.Win32.RegistryValueKind.DWord)
 
                 'Close Open Keys
-                Vt1.Close()
+                key.Close()
 
                 'Report Successful Operation
                 My.Forms.WelmeMex.Message_Status_Success()
@@ -124,13 +124,13 @@ Partial Public Class LanreRio_Pages
             'Begin Try Statement
             Try
 
-                Dim Vt1 As RegistryKey = Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Policies\System", True)
+                Dim key As RegistryKey = Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Policies\System", True)
                 ' The Disable and Enable pair writes 0 and 2 to this value. Keep them paired if
                 ' either changes.
-                Vt1.SetValue("ConsentPromptBehaviorAdmin", "0", Microsoft.Win32.RegistryValueKind.DWord)
+                key.SetValue("ConsentPromptBehaviorAdmin", "0", Microsoft.Win32.RegistryValueKind.DWord)
 
                 'Close Open Keys
-                Vt1.Close()
+                key.Close()
 
                 'Report Successful Operation
                 My.Forms.WelmeMex.Message_Status_Success()
@@ -157,12 +157,12 @@ Partial Public Class LanreRio_Pages
             'Begin Try Statement
             Try
 
-                Dim Vt1 As RegistryKey = Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Policies\System", True)
+                Dim key As RegistryKey = Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Policies\System", True)
                 ' The string "2" is stored as DWORD 2.
-                Vt1.SetValue("ConsentPromptBehaviorAdmin", "2", Microsoft.Win32.RegistryValueKind.DWord)
+                key.SetValue("ConsentPromptBehaviorAdmin", "2", Microsoft.Win32.RegistryValueKind.DWord)
 
                 'Close Open Keys
-                Vt1.Close()
+                key.Close()
 
                 'Report Successful Operation
                 My.Forms.WelmeMex.Message_Status_Success()
@@ -189,12 +189,12 @@ Partial Public Class LanreRio_Pages
             'Begin Try Statement
             Try
 
-                Dim Vt1 As RegistryKey = Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Policies\System", True)
+                Dim key As RegistryKey = Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Policies\System", True)
                 ' The Disable and Enable pair writes 0 and 1 to this value.
-                Vt1.SetValue("ConsentPromptBehaviorUser", "0", Microsoft.Win32.RegistryValueKind.DWord)
+                key.SetValue("ConsentPromptBehaviorUser", "0", Microsoft.Win32.RegistryValueKind.DWord)
 
                 'Close Open Keys
-                Vt1.Close()
+                key.Close()
 
                 'Report Successful Operation
                 My.Forms.WelmeMex.Message_Status_Success()
@@ -221,11 +221,11 @@ Partial Public Class LanreRio_Pages
             'Begin Try Statement
             Try
 
-                Dim Vt1 As RegistryKey = Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Policies\System", True)
-                Vt1.SetValue("ConsentPromptBehaviorUser", "1", Microsoft.Win32.RegistryValueKind.DWord)
+                Dim key As RegistryKey = Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Policies\System", True)
+                key.SetValue("ConsentPromptBehaviorUser", "1", Microsoft.Win32.RegistryValueKind.DWord)
 
                 'Close Open Keys
-                Vt1.Close()
+                key.Close()
 
                 'Report Successful Operation
                 My.Forms.WelmeMex.Message_Status_Success()
@@ -254,11 +254,11 @@ Partial Public Class LanreRio_Pages
 
                 ' Only the EnableLUA handlers show the reboot message. The prompt behavior values
                 ' above are written without it.
-                Dim Vt1 As RegistryKey = Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Policies\System", True)
-                Vt1.SetValue("EnableLUA", "0", Microsoft.Win32.RegistryValueKind.DWord)
+                Dim key As RegistryKey = Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Policies\System", True)
+                key.SetValue("EnableLUA", "0", Microsoft.Win32.RegistryValueKind.DWord)
 
                 'Close Open Keys
-                Vt1.Close()
+                key.Close()
 
                 'Report Successful Operation
                 My.Forms.WelmeMex.Message_Status_Success()

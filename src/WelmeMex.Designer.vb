@@ -306,5 +306,5 @@ Partial Class WelmeMex
     Friend WithEvents Button_NetworkC_Remove As System.Windows.Forms.Button
     Friend WithEvents Button_NetworkC_Add As System.Windows.Forms.Button
     Friend WithEvents ComboBox_Views As System.Windows.Forms.ComboBox
-    Private strLastClickedNode As System.Windows.Forms.TreeNode
+    Private LastClickedNode As System.Windows.Forms.TreeNode
 End Class

@@ -158,7 +158,7 @@ Partial Public Class WelmeMex
             Message_Access_Denied()
         End Try
     End Sub
-    Private Sub Link_IZArc_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Link_Zip_IZArc.LinkClicked
+    Private Sub Link_Zip_IZArc_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Link_Zip_IZArc.LinkClicked
         ' *** DESCRIPTION ***
         ' Opens link in browser
         ' *** END DESCRIPTION ***
@@ -278,7 +278,7 @@ Partial Public Class WelmeMex
 
     End Sub 'Button_OwnershipRemove_Click
 
-    Private Sub lnkFolder_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Link_Folder.LinkClicked
+    Private Sub Link_Folder_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Link_Folder.LinkClicked
         ' *** DESCRIPTION ***
         ' Opens link in browser
         ' *** END DESCRIPTION ***
@@ -286,9 +286,9 @@ Partial Public Class WelmeMex
             System.Diagnostics.Process.Start("http://support.microsoft.com/default.aspx?kbid=813711")
         Catch ex As Exception
         End Try
-    End Sub 'lnkFolder
+    End Sub 'Link_Folder
 
-    Private Sub btnFolder_Apply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Folder_Apply.Click
+    Private Sub Button_Folder_Apply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Folder_Apply.Click
         ' *** DESCRIPTION ***
         ' Sets folder views to desired number
         ' *** END DESCRIPTION ***
@@ -320,18 +320,16 @@ Partial Public Class WelmeMex
             Case Else
                 Proper_Value = 5000
         End Select
-        ' Option Strict Off lets Proper_Value hold the number as a String. CInt then CStr gives
-        ' plain digits such as "25000", which SetValue parses into the DWORD. Combo text that
-        ' matches no case, including typed text, falls back to 5000.
-        Dim Proper_Value_Integer As Integer = CInt(Proper_Value)
-        Dim Proper_Value_String_To_Write As String = CStr(Proper_Value_Integer)
+        ' Option Strict Off lets Proper_Value hold the number as a String of plain digits such
+        ' as "25000", which SetValue parses into the DWORD. Combo text that matches no case,
+        ' including typed text, falls back to 5000.
 
         Dim regSHELL As RegistryKey
         ' OpenSubKey sits outside the Try. If the key is missing it returns Nothing, the SetValue
         ' and Close below both throw and are swallowed, and the ShellNoRoam write still runs.
         regSHELL = Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\Shell", True)
         Try
-            regSHELL.SetValue("BagMRU Size", Proper_Value_String_To_Write, RegistryValueKind.DWord)
+            regSHELL.SetValue("BagMRU Size", Proper_Value, RegistryValueKind.DWord)
         Catch ex As Exception
         End Try
 
@@ -343,7 +341,7 @@ Partial Public Class WelmeMex
         Dim regSHELL_NoRoam As RegistryKey
         regSHELL_NoRoam = Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\ShellNoRoam", True)
         Try
-            regSHELL_NoRoam.SetValue("BagMRU Size", Proper_Value_String_To_Write, RegistryValueKind.DWord)
+            regSHELL_NoRoam.SetValue("BagMRU Size", Proper_Value, RegistryValueKind.DWord)
         Catch ex As Exception
         End Try
         Try
@@ -354,9 +352,9 @@ Partial Public Class WelmeMex
         ' This text is set whether or not either write succeeded. With 25000 it reads "25,000
         ' views applied." where the culture groups digits with commas.
         Text_Folder_Display.Text = FormatNumber(Proper_Value, 0) & " views applied."
-    End Sub 'btnFolder_Apply
+    End Sub 'Button_Folder_Apply
 
-    Private Sub btnFolder_Reset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Folder_Reset.Click
+    Private Sub Button_Folder_Reset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Folder_Reset.Click
         ' *** DESCRIPTION ***
         ' Completely removes folder settings from the registry.
         ' *** END DESCRIPTION ***
@@ -425,9 +423,9 @@ Partial Public Class WelmeMex
 
         Text_Folder_Display.Text = "Folder Views Reset."
 
-    End Sub 'btnFolder_Reset
+    End Sub 'Button_Folder_Reset
 
-    Private Sub btnFolder_ReadShell_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Folder_ReadShell.Click
+    Private Sub Button_Folder_ReadShell_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Folder_ReadShell.Click
         ' *** DESCRIPTION ***
         ' Checks the number of logs set for folders to save.
         ' *** END DESCRIPTION ***
@@ -463,9 +461,9 @@ Partial Public Class WelmeMex
                 Text_Folder_Display.Text = "Value couldn't be read."
             End Try
         End If
-    End Sub 'btnFolder_ReadShell
+    End Sub 'Button_Folder_ReadShell
 
-    Private Sub btnFolder_ReadShellNoRoam_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Folder_ReadShellNoRoam.Click
+    Private Sub Button_Folder_ReadShellNoRoam_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Folder_ReadShellNoRoam.Click
         ' *** DESCRIPTION ***
         ' Checks the number of logs set for folders to save.
         ' *** END DESCRIPTION ***
@@ -500,7 +498,7 @@ Partial Public Class WelmeMex
             End Try
         End If
 
-    End Sub 'btnFolder_ReadShellNoRoam
+    End Sub 'Button_Folder_ReadShellNoRoam
 
     Private Sub Button_Shortcut_Remove_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Shortcut_Remove.Click
         ' *** DESCRIPTION ***

@@ -14,7 +14,6 @@ Partial Public Class WelmeMex
     Private Function GetMyStrings(ByVal RegKeyLocation As String) As String
         Dim countArray() As String
         Dim countOne As Integer
-        Dim tempString As String = ""
         ' Clearing first means a second call replaces the list rather than appending duplicates.
         ComboBox_Ext_List.Items.Clear()
         TextBox_Ext_Status.Text = "Reading extensions... "
@@ -27,8 +26,7 @@ Partial Public Class WelmeMex
         For countOne = 0 To countArray.Length - 1
             ' Lets the form repaint and handle input while a long list of subkeys loads.
             Application.DoEvents()
-            tempString = CStr(countArray(countOne))
-            ComboBox_Ext_List.Items.AddRange(New Object() {tempString})
+            ComboBox_Ext_List.Items.AddRange(New Object() {countArray(countOne)})
         Next
 
         ComboBox_Ext_List.Visible = True

@@ -5,7 +5,7 @@ Imports VB = Microsoft.VisualBasic
 Partial Public Class WelmeMex
     Inherits System.Windows.Forms.Form
 
-    Private Sub FormLanreRio_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub WelmeMex_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Me.SuspendLayout()
 
@@ -285,7 +285,7 @@ Partial Public Class WelmeMex
                 'Unknown or Unsupported OS
                 MessageBox.Show("This version of Windows is not supported!", "LanreRio Tweaker", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
 
-                ' Closing from inside Load does not stop FormLanreRio_Load; the rest of its setup
+                ' Closing from inside Load does not stop WelmeMex_Load; the rest of its setup
                 ' still runs on the closing form.
                 Me.Close()
 
@@ -417,7 +417,7 @@ Partial Public Class WelmeMex
         Change_View_Vista()
     End Sub
 
-    Private Sub TreeView1_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles TreeView_Common.AfterSelect
+    Private Sub TreeView_Common_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles TreeView_Common.AfterSelect
 
         e.Node.ForeColor = SystemColors.HighlightText
         e.Node.BackColor = SystemColors.Highlight
@@ -425,8 +425,8 @@ Partial Public Class WelmeMex
         Dim nValueX As Integer
         Dim nValueY As Integer
 
-        If Not (strLastClickedNode Is Nothing) Then
-            With strLastClickedNode
+        If Not (LastClickedNode Is Nothing) Then
+            With LastClickedNode
                 .ForeColor = SystemColors.WindowText
                 .BackColor = SystemColors.Window
                 ' Replace strips every " »" in the text, not only the trailing marker, so a node
@@ -436,15 +436,12 @@ Partial Public Class WelmeMex
         End If
 
         ' You must remember the new last clicked node
-        strLastClickedNode = e.Node
+        LastClickedNode = e.Node
         'Mark it!
-        strLastClickedNode.Text = strLastClickedNode.Text & " »"
+        LastClickedNode.Text = LastClickedNode.Text & " »"
 
         nValueX = 0
         nValueY = 0
-
-        Dim width As Integer = 390
-        Dim height As Integer = 395
 
         'This just converts the treeview node to a string.
         Dim ButtonClick As String = e.Node.Name
@@ -644,9 +641,9 @@ Partial Public Class WelmeMex
 
     Private Sub Button_UAC_DisplayOff_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_UAC_DisplayOff.Click
 
-        Dim strOS As Integer = OS_Check()
+        Dim OS_Choice As Integer = OS_Check()
 
-        Select Case strOS
+        Select Case OS_Choice
 
             ' Only the exact build 6000 may write UAC settings, and each click reads the build
             ' number again.
@@ -678,9 +675,9 @@ Partial Public Class WelmeMex
 
     Private Sub Button_UAC_DisplayOn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_UAC_DisplayOn.Click
 
-        Dim strOS As Integer = OS_Check()
+        Dim OS_Choice As Integer = OS_Check()
 
-        Select Case strOS
+        Select Case OS_Choice
 
             Case Is = 6000
 
@@ -708,9 +705,9 @@ Partial Public Class WelmeMex
 
     Private Sub Button_UAC_AdminDisable_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_UAC_AdminDisable.Click
 
-        Dim strOS As Integer = OS_Check()
+        Dim OS_Choice As Integer = OS_Check()
 
-        Select Case strOS
+        Select Case OS_Choice
 
             Case Is = 6000
 
@@ -738,9 +735,9 @@ Partial Public Class WelmeMex
 
     Private Sub Button_UAC_AdminEnable_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_UAC_AdminEnable.Click
 
-        Dim strOS As Integer = OS_Check()
+        Dim OS_Choice As Integer = OS_Check()
 
-        Select Case strOS
+        Select Case OS_Choice
 
             Case Is = 6000
 
@@ -768,9 +765,9 @@ Partial Public Class WelmeMex
 
     Private Sub Button_UAC_UserDisable_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_UAC_UserDisable.Click
 
-        Dim strOS As Integer = OS_Check()
+        Dim OS_Choice As Integer = OS_Check()
 
-        Select Case strOS
+        Select Case OS_Choice
 
             Case Is = 6000
 
@@ -798,9 +795,9 @@ Partial Public Class WelmeMex
 
     Private Sub Button_UAC_UserEnable_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_UAC_UserEnable.Click
 
-        Dim strOS As Integer = OS_Check()
+        Dim OS_Choice As Integer = OS_Check()
 
-        Select Case strOS
+        Select Case OS_Choice
 
             Case Is = 6000
 
@@ -828,9 +825,9 @@ Partial Public Class WelmeMex
 
     Private Sub Button_UAC_Disable_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_UAC_Disable.Click
 
-        Dim strOS As Integer = OS_Check()
+        Dim OS_Choice As Integer = OS_Check()
 
-        Select Case strOS
+        Select Case OS_Choice
 
             Case Is = 6000
 
@@ -873,11 +870,11 @@ Partial Public Class WelmeMex
             'Begin Try Statement
             Try
 
-                Dim Vt1 As RegistryKey = Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Policies\System", True)
-                Vt1.SetValue("EnableLUA", "1", Microsoft.Win32.RegistryValueKind.DWord)
+                Dim key As RegistryKey = Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Policies\System", True)
+                key.SetValue("EnableLUA", "1", Microsoft.Win32.RegistryValueKind.DWord)
 
                 'Close Open Keys
-                Vt1.Close()
+                key.Close()
 
                 'Report Successful Operation
                 My.Forms.WelmeMex.Message_Status_Success()
@@ -1001,35 +998,35 @@ Partial Public Class WelmeMex
                 ' CreateSubKey opens the key if it already exists, so running Add again overwrites
                 ' the values instead of failing. Its returned key is discarded and the key is
                 ' reopened writable here.
-                Dim XyC1a As RegistryKey = Registry.ClassesRoot.OpenSubKey("CLSID\{98641F47-8C25-4936-BEE4-C2CE1298969D}", True)
-                XyC1a.SetValue("", "User Accounts (Classic)")
-                XyC1a.SetValue("InfoTip", "Starts the Windows 2000 style User Accounts dialog.")
+                Dim UserAccounts_Key As RegistryKey = Registry.ClassesRoot.OpenSubKey("CLSID\{98641F47-8C25-4936-BEE4-C2CE1298969D}", True)
+                UserAccounts_Key.SetValue("", "User Accounts (Classic)")
+                UserAccounts_Key.SetValue("InfoTip", "Starts the Windows 2000 style User Accounts dialog.")
 
                 ' The DefaultIcon key is created before it is opened, because OpenSubKey returns
                 ' Nothing for a missing key. Using that Nothing would raise an exception and show
                 ' the failure message.
                 Registry.ClassesRoot.CreateSubKey("CLSID\{98641F47-8C25-4936-BEE4-C2CE1298969D}\DefaultIcon")
-                Dim XyC1b As RegistryKey = Registry.ClassesRoot.OpenSubKey("CLSID\{98641F47-8C25-4936-BEE4-C2CE1298969D}\DefaultIcon", True)
-                XyC1b.SetValue("", "%SystemRoot%\\\\System32\\\\shell32.dll,111")
+                Dim UserAccounts_Icon_Key As RegistryKey = Registry.ClassesRoot.OpenSubKey("CLSID\{98641F47-8C25-4936-BEE4-C2CE1298969D}\DefaultIcon", True)
+                UserAccounts_Icon_Key.SetValue("", "%SystemRoot%\\\\System32\\\\shell32.dll,111")
 
                 Registry.ClassesRoot.CreateSubKey("CLSID\{98641F47-8C25-4936-BEE4-C2CE1298969D}\Shell")
                 ' Each level is created in turn, parent first, down to the command key.
                 Registry.ClassesRoot.CreateSubKey("CLSID\{98641F47-8C25-4936-BEE4-C2CE1298969D}\Shell\Open")
                 Registry.ClassesRoot.CreateSubKey("CLSID\{98641F47-8C25-4936-BEE4-C2CE1298969D}\Shell\Open\command")
-                Dim XyC1c As RegistryKey = Registry.ClassesRoot.OpenSubKey("CLSID\{98641F47-8C25-4936-BEE4-C2CE1298969D}\Shell\Open\command", True)
-                XyC1c.SetValue("", "Control Userpasswords2")
+                Dim UserAccounts_Command_Key As RegistryKey = Registry.ClassesRoot.OpenSubKey("CLSID\{98641F47-8C25-4936-BEE4-C2CE1298969D}\Shell\Open\command", True)
+                UserAccounts_Command_Key.SetValue("", "Control Userpasswords2")
 
                 'Local Machine
                 Registry.LocalMachine.CreateSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\ControlPanel\NameSpace\{98641F47-8C25-4936-BEE4-C2CE1298969D}")
                 ' The NameSpace entry under LocalMachine is what makes Control Panel list the
                 ' CLSID defined above. Without it, the ClassesRoot keys alone show nothing.
-                Dim XyC2 As RegistryKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\ControlPanel\NameSpace\{98641F47-8C25-4936-BEE4-C2CE1298969D}", True)
-                XyC2.SetValue("", "Add the Windows 2000 style User Accounts to Control Panel")
+                Dim UserAccounts_NameSpace_Key As RegistryKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\ControlPanel\NameSpace\{98641F47-8C25-4936-BEE4-C2CE1298969D}", True)
+                UserAccounts_NameSpace_Key.SetValue("", "Add the Windows 2000 style User Accounts to Control Panel")
 
                 'Close Open Keys
-                XyC1a.Close()
-                XyC1b.Close()
-                XyC2.Close()
+                UserAccounts_Key.Close()
+                UserAccounts_Icon_Key.Close()
+                UserAccounts_NameSpace_Key.Close()
 
                 'Report Successful Operation
                 My.Forms.WelmeMex.Message_Status_Success()
@@ -1095,14 +1092,14 @@ Partial Public Class WelmeMex
 
                 ' OpenSubKey returns Nothing when the "don't load" key does not exist. The call
                 ' below then throws and the failure message is shown.
-                Dim WinX As RegistryKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Control Panel\don't load", True)
+                Dim DontLoad_Key As RegistryKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Control Panel\don't load", True)
                 ' Passing True makes DeleteValue throw when ncpa.cpl is not listed. Clicking Add
                 ' when the entry is already absent reports failure. Add removes the entry and
                 ' Remove writes it, so the button names describe the applet and not the value.
-                WinX.DeleteValue("ncpa.cpl", True)
+                DontLoad_Key.DeleteValue("ncpa.cpl", True)
 
                 'Close Open Keys
-                WinX.Close()
+                DontLoad_Key.Close()
 
                 'Report Successful Operation
                 My.Forms.WelmeMex.Message_Status_Success()
@@ -1128,13 +1125,13 @@ Partial Public Class WelmeMex
             'Begin Try Statement
             Try
 
-                Dim WinY As RegistryKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Control Panel\don't load", True)
+                Dim DontLoad_Key As RegistryKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Control Panel\don't load", True)
                 ' Only the value name matters under "don't load", so the data is an empty string.
                 ' Writing it again simply overwrites the existing value.
-                WinY.SetValue("ncpa.cpl", "", Microsoft.Win32.RegistryValueKind.String)
+                DontLoad_Key.SetValue("ncpa.cpl", "", Microsoft.Win32.RegistryValueKind.String)
 
                 'Close Open Keys
-                WinY.Close()
+                DontLoad_Key.Close()
 
                 'Report Successful Operation
                 My.Forms.WelmeMex.Message_Status_Success()
@@ -1305,13 +1302,13 @@ Partial Public Class WelmeMex
                 ' Registry key names are not case sensitive, so "Software" here and "SOFTWARE" in
                 ' the Show handler open the same key. OpenSubKey returns Nothing if UserList is
                 ' missing, and that ends in the failure message.
-                Dim WinXP As RegistryKey = Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows NT\CurrentVersion\Winlogon\SpecialAccounts\UserList", True)
+                Dim UserList_Key As RegistryKey = Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows NT\CurrentVersion\Winlogon\SpecialAccounts\UserList", True)
                 ' The string "00000000" is stored as DWORD 0. Following the button names, 0 hides
                 ' the account and 1 shows it.
-                WinXP.SetValue("ASPNET", "00000000", Microsoft.Win32.RegistryValueKind.DWord)
+                UserList_Key.SetValue("ASPNET", "00000000", Microsoft.Win32.RegistryValueKind.DWord)
 
                 'Close Open Keys
-                WinXP.Close()
+                UserList_Key.Close()
 
                 'Report Successful Operation
                 My.Forms.WelmeMex.Message_Status_Success()
@@ -1339,12 +1336,12 @@ Partial Public Class WelmeMex
             'Begin Try Statement
             Try
 
-                Dim WinXP As RegistryKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows NT\CurrentVersion\Winlogon\SpecialAccounts\UserList", True)
+                Dim UserList_Key As RegistryKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows NT\CurrentVersion\Winlogon\SpecialAccounts\UserList", True)
                 ' "00000001" is stored as DWORD 1.
-                WinXP.SetValue("ASPNET", "00000001", Microsoft.Win32.RegistryValueKind.DWord)
+                UserList_Key.SetValue("ASPNET", "00000001", Microsoft.Win32.RegistryValueKind.DWord)
 
                 'Close Open Keys
-                WinXP.Close()
+                UserList_Key.Close()
 
                 'Report Successful Operation
                 My.Forms.WelmeMex.Message_Status_Success()
