@@ -22,14 +22,14 @@ Public Class LanreRio_Functions
     ''' no read succeeds.
     ''' </summary>
     Public Function OS_Check()
-        Dim Windows_9x As Integer = 0
+        Dim Build_Number As Integer = 0
         Dim Windows_NT_NT_Key As Microsoft.Win32.RegistryKey
         Try
             Windows_NT_NT_Key = Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows NT\CurrentVersion")
             ' Assigning the registry value to an Integer converts it implicitly. A missing key
             ' (OpenSubKey gives Nothing) or a non-numeric value throws here, which shows the
             ' warning and closes the form.
-            Windows_9x = Windows_NT_NT_Key.GetValue("CurrentBuildNumber")
+            Build_Number = Windows_NT_NT_Key.GetValue("CurrentBuildNumber")
             Windows_NT_NT_Key.Close()
 
         Catch ex As Exception
@@ -43,21 +43,21 @@ Public Class LanreRio_Functions
         Try
 
             Windows_NT_NT_Key = Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows NT\CurrentVersion")
-            Windows_9x = Windows_NT_NT_Key.GetValue("CurrentBuildNumber")
+            Build_Number = Windows_NT_NT_Key.GetValue("CurrentBuildNumber")
             Windows_NT_NT_Key.Close()
             ' Builds 7100 through 7600 all report as 7600, so callers can test one number for that
             ' range. For example, 7100 becomes 7600, while 7601 stays 7601.
-            If Windows_9x >= 7100 And Windows_9x <= 7600 Then
-                Windows_9x = 7600
+            If Build_Number >= 7100 And Build_Number <= 7600 Then
+                Build_Number = 7600
 
             End If
 
-            Return Windows_9x
+            Return Build_Number
         Catch ex As Exception
 
 
         End Try
-        Return Windows_9x
+        Return Build_Number
     End Function
     ''' <summary>
     ''' Returns the installed UI culture name, such as "en-US", and falls back to "en-US" if reading
@@ -182,17 +182,17 @@ Public Class LanreRio_Functions
         Else
 
         End If
-        Dim Windows_9x As Integer
+        Dim Build_Number As Integer
 
         ' OS_Check can show a warning and close this form before it returns.
-        Windows_9x = OS_Check()
+        Build_Number = OS_Check()
 
-        If Windows_9x <> 6001 Or Windows_9x <> 6002 Then
+        If Build_Number <> 6001 Or Build_Number <> 6002 Then
             WelmeMex.TreeView_Common.Nodes.RemoveByKey("NdVistaSP1")
         End If
         WelmeMex.TreeView_Common.Nodes.RemoveByKey("NdVistaSP1")
         ' Builds 6001 and later drop NdVista64 even on an AMD64 machine.
-        If Windows_9x >= 6001 Then
+        If Build_Number >= 6001 Then
             WelmeMex.TreeView_Common.Nodes.RemoveByKey("NdVista64")
         End If
         WelmeMex.TreeView_Common.Nodes.RemoveByKey("Nd2003")
@@ -410,20 +410,20 @@ Public Class LanreRio_Functions
 
         Dim IE_MaxConnections_Key As Microsoft.Win32.RegistryKey
 
-        Dim IE_MCV As String = Nothing
+        Dim IE_MaxConnections_Value As String = Nothing
         Try
             IE_MaxConnections_Key = Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Internet Settings")
 
             Try
                 ' Retrieving the value of Key
-                IE_MCV = CStr(IE_MaxConnections_Key.GetValue("MaxConnectionsPer1_0Server"))
+                IE_MaxConnections_Value = CStr(IE_MaxConnections_Key.GetValue("MaxConnectionsPer1_0Server"))
                 ' A Nothing string compares as an empty string, which sorts below " ", so a
                 ' missing value shows "Default". A number such as "10" starts with a digit and
                 ' sorts above " ".
-                If IE_MCV < " " Then
+                If IE_MaxConnections_Value < " " Then
                     LanreRio_Pages.TextBox_IECurrent.Text = "Default"
                 Else
-                    LanreRio_Pages.TextBox_IECurrent.Text = IE_MCV
+                    LanreRio_Pages.TextBox_IECurrent.Text = IE_MaxConnections_Value
                 End If
 
             Catch ex As Exception
@@ -437,13 +437,13 @@ Public Class LanreRio_Functions
 
         Catch ex As Exception
         End Try
-        If IE_MCV < " " Then
+        If IE_MaxConnections_Value < " " Then
             LanreRio_Pages.ComboBox_IE_Connections.Text = "Default"
-        ElseIf IE_MCV = "10" Then
+        ElseIf IE_MaxConnections_Value = "10" Then
             LanreRio_Pages.ComboBox_IE_Connections.Text = "10"
-        ElseIf IE_MCV = "15" Then
+        ElseIf IE_MaxConnections_Value = "15" Then
             LanreRio_Pages.ComboBox_IE_Connections.Text = "15"
-        ElseIf IE_MCV = "25" Then
+        ElseIf IE_MaxConnections_Value = "25" Then
             LanreRio_Pages.ComboBox_IE_Connections.Text = "25"
         Else
             LanreRio_Pages.ComboBox_IE_Connections.Text = "Default"

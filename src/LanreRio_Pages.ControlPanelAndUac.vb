@@ -294,7 +294,7 @@ Partial Public Class LanreRio_Pages
 #Region "Vista32/64 UAC - Vista3D Tweaker"
 
 
-    'Setup Tooltip in "LanreRio_Pages.vb"
+    'Setup Tooltip in "LanreRio_Pages.ControlPanelAndUac.vb"
     Sub Setup_ToolTips_VistaUAC()
 
         'Test for Proper OS

@@ -4,7 +4,7 @@ Partial Public Class LanreRio_Pages
     Private Sub Button_Win7Wallpaper_Disable_Click(sender As Object, e As EventArgs) Handles Button_Win7Wallpaper_Disable.Click
         ' Only the five exact locale strings below remove anything. Any other label text deletes
         ' nothing but still reports success.
-        Dim tLOS As String = Label_Local_Info.Text
+        Dim localstring As String = Label_Local_Info.Text
         ' CInt runs outside the Try, so a result it cannot convert escapes this handler. Values
         ' below 7600 are refused here, with no upper limit.
         Select Case CInt(LanreRio_Functions.OS_Check())
@@ -22,7 +22,7 @@ Partial Public Class LanreRio_Pages
                     ' Each of the five locales keeps its own MCT wallpaper folder and deletes the
                     ' other four. The value names are full folder paths: with WinDir set to
                     ' C:\Windows, the first one is C:\Windows\Globalization\MCT\MCT-AU\Wallpaper.
-                    Select Case tLOS
+                    Select Case localstring
                         Case "en-US"
                             ' With throwOnMissingValue False a folder entry that is already absent
                             ' is no error, so the remaining deletes still run.

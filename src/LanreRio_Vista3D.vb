@@ -30,8 +30,8 @@ Public Class LanreRio_Vista3D
             Dim file As String
             ' SystemRoot holds the Windows directory, for example C:\Windows, which makes TDir
             ' C:\Windows\System32.
-            Dim ComSpec As String = Environ("SystemRoot")
-            Dim TDir As String = ComSpec + "\System32"
+            Dim Sys_Root As String = Environ("SystemRoot")
+            Dim TDir As String = Sys_Root + "\System32"
             Dim Options As String = Nothing
             Options = "aurora"
 
@@ -58,8 +58,8 @@ Public Class LanreRio_Vista3D
     Private Function Vista_3D_Bubbles()
         Try
             Dim file As String
-            Dim ComSpec As String = Environ("SystemRoot")
-            Dim TDir As String = ComSpec + "\System32"
+            Dim Sys_Root As String = Environ("SystemRoot")
+            Dim TDir As String = Sys_Root + "\System32"
             Dim Options As String = Nothing
             ' Runs winsat's d3d assessment with these options in place of the aurora demo.
             Options = "d3d -objs C(20) -texshader -totalobj 50"
