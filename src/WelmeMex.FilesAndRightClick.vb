@@ -475,17 +475,17 @@ Partial Public Class WelmeMex
         End If
 
 
-        Dim regCURVER_NoRoam As RegistryKey
+        Dim regSHELL_NoRoam As RegistryKey
         Dim strShellNoRoam_Num As String = ""
         ' The key is opened read-only, since this handler only reads.
-        regCURVER_NoRoam = Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\ShellNoRoam")
+        regSHELL_NoRoam = Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\ShellNoRoam")
         Try
-            strShellNoRoam_Num = (regCURVER_NoRoam.GetValue("BagMRU Size", 0))
+            strShellNoRoam_Num = (regSHELL_NoRoam.GetValue("BagMRU Size", 0))
         Catch ex As Exception
         End Try
 
         Try
-            regCURVER_NoRoam.Close()
+            regSHELL_NoRoam.Close()
         Catch ex As Exception
         End Try
         If (strShellNoRoam_Num = "0") Then
