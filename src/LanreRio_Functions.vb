@@ -23,14 +23,14 @@ Public Class LanreRio_Functions
     ''' </summary>
     Public Function OS_Check()
         Dim Build_Number As Integer = 0
-        Dim Windows_NT_NT_Key As Microsoft.Win32.RegistryKey
+        Dim Windows_NT_Key As Microsoft.Win32.RegistryKey
         Try
-            Windows_NT_NT_Key = Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows NT\CurrentVersion")
+            Windows_NT_Key = Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows NT\CurrentVersion")
             ' Assigning the registry value to an Integer converts it implicitly. A missing key
             ' (OpenSubKey gives Nothing) or a non-numeric value throws here, which shows the
             ' warning and closes the form.
-            Build_Number = Windows_NT_NT_Key.GetValue("CurrentBuildNumber")
-            Windows_NT_NT_Key.Close()
+            Build_Number = Windows_NT_Key.GetValue("CurrentBuildNumber")
+            Windows_NT_Key.Close()
 
         Catch ex As Exception
             MessageBox.Show("Unable to read the Windows NT Build Number!", "LanreRio Tweaker", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -42,9 +42,9 @@ Public Class LanreRio_Functions
 
         Try
 
-            Windows_NT_NT_Key = Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows NT\CurrentVersion")
-            Build_Number = Windows_NT_NT_Key.GetValue("CurrentBuildNumber")
-            Windows_NT_NT_Key.Close()
+            Windows_NT_Key = Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows NT\CurrentVersion")
+            Build_Number = Windows_NT_Key.GetValue("CurrentBuildNumber")
+            Windows_NT_Key.Close()
             ' Builds 7100 through 7600 all report as 7600, so callers can test one number for that
             ' range. For example, 7100 becomes 7600, while 7601 stays 7601.
             If Build_Number >= 7100 And Build_Number <= 7600 Then
